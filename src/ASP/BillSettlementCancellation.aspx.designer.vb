@@ -8,6 +8,7 @@ Namespace ASP
     <Global.System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class insurance_billsettlementcancellation_aspx
         Inherits Global.Insurance_BillSettlementCancellation
+        Implements Global.System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
 

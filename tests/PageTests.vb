@@ -72,8 +72,15 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub CustomerCodeWithDatesListsThatCustomersReceipts()
-        Dim answer = Search(MonthAgo, Today, customerCode:="TC1")
+    Public Sub PickedCustomerWithDatesListsThatCustomersReceipts()
+        Dim browser = SignedIn()
+        Dim suggestions = Text.Json.JsonDocument.Parse(browser.Send("/Insurance/CustomerSearch.ashx?term=ALPHA").Content.ReadAsStringAsync().Result).RootElement
+        Assert.Equal(1, suggestions.GetArrayLength())
+        Assert.Equal("Test Alpha Insurance", suggestions(0).GetProperty("label").GetString())
+        Dim code = suggestions(0).GetProperty("code").GetString()
+        Assert.Equal("TC1", code)
+
+        Dim answer = Search(MonthAgo, Today, customerCode:=code)
         Assert.Equal(1, Browser.RowCount(answer))
         Assert.Contains("900001", answer)
         Assert.Contains("Test Alpha Insurance", answer)

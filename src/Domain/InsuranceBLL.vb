@@ -27,6 +27,11 @@ Namespace Cylaza.Sysatro.CAS.Domain
             Return objDb.GetDataTable(ssql, rcNo, billNo)
         End Function
 
+        ' The customers whose names contain the typed text, for the customer picker.
+        Public Function GetCustomers(ByVal name As String) As DataTable
+            Return objDb.GetDataTable("SELECT CU_CODE, CU_NAME FROM CUSTOMERMAST WHERE CU_NAME ILIKE '%' || @p0 || '%' ORDER BY CU_NAME", name)
+        End Function
+
     End Class
 
 End Namespace

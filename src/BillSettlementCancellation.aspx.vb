@@ -121,18 +121,20 @@ Partial Class Insurance_BillSettlementCancellation
                                                                     DateTimeStyles.AdjustToUniversal, _
                                                                     dttoDate)
 
-                ' Unparseable dates raise an exception instead of showing a warning.
+                ' Unparseable dates show a warning and stop the search.
                 If isValidFromDate = False Then
-                    Throw New Exception("Error  in From Date")
+                    RunScript("ShowError('Warning','Error in From Date');")
+                    Exit Sub
                 End If
                 If isValidToDate = False Then
-                    Throw New Exception("Error in To Date")
+                    RunScript("ShowError('Warning','Error in To Date');")
+                    Exit Sub
                 End If
                 ' Both bounds are inclusive whole days, from 00:00:00 on the from date to 23:59:59
                 ' on the to date.
-                If txtFromdate.Text <> "" Then strCond = " and RECPCOLLECTIONMAST.RCD_DATE >= To_Date('" & dtfromDate.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InstalledUICulture) & " 00:00:00','dd/MM/yyyy hh24:mi:ss') "
+                If txtFromdate.Text <> "" Then strCond = " and RECPCOLLECTIONMAST.RCD_DATE >= To_Date('" & dtfromDate.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " 00:00:00','dd/MM/yyyy hh24:mi:ss') "
                 If txtTodate.Text <> "" Then
-                    strCond = strCond & " And RECPCOLLECTIONMAST.RCD_DATE <= To_Date('" & dttoDate.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InstalledUICulture) & " 23:59:59','dd/MM/yyyy hh24:mi:ss') "
+                    strCond = strCond & " And RECPCOLLECTIONMAST.RCD_DATE <= To_Date('" & dttoDate.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " 23:59:59','dd/MM/yyyy hh24:mi:ss') "
                 End If
                 If dtfromDate > dttoDate Then
                     RunScript("ShowError('Warning','From date should be less than to date');")

@@ -87,8 +87,9 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub DatesOutOfOrderOrWithoutToDateWarn()
+    Public Sub DatesOutOfOrderUnreadableOrWithoutToDateWarn()
         Assert.Contains("ShowError('Warning','From date should be less than to date');", Search(Today, MonthAgo))
+        Assert.Contains("ShowError('Warning','Error in From Date');", Search("31/02/2026", Today))
         Assert.Contains("ShowError('Warning','Please enter to date');", Search(MonthAgo, ""))
     End Sub
 
